@@ -23,6 +23,8 @@ Public Class Ctl_GcCdBox
     Public Property orgNeedValidCheck As Boolean 'フォーカスを離れた時にCdCheckする
     Public Property orgNeedKeyDownSansyo As Boolean
     Public Property orgNeedZaikoYou As Boolean
+    Public m_GaikokuCheckOn As Integer
+    Public m_GaikokuLockOn As Integer
 
     Public Sub New()
     End Sub

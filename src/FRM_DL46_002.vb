@@ -103,6 +103,7 @@ Public Class FRM_DL46_002
             txtJyuNoFr_Validated(Nothing, Nothing)
             txtJyuNoTo_Validated(Nothing, Nothing)
             txtDenYmdFr_Validated(Nothing, Nothing)
+            If ErrCheck(strErrAt) < 0 Then Exit Sub
 
             ' On failure the dialog stays open and the message is shown in Finally. Nothing is
             ' written to the shared settings.

@@ -170,3 +170,21 @@ CREATE TABLE D72_NYUKN_BD (
     CHECK_MK    int           NOT NULL DEFAULT 0,
     PRIMARY KEY (KAISYA_CD, DATA_NO, LINE_NO)
 );
+
+-- 海外文書(発注)の共有設定 (one row a company, read by every terminal)
+CREATE TABLE M02_DL46_KYOYU (
+    KAISYA_CD           varchar(10) NOT NULL PRIMARY KEY,
+    CONSIGNNEE_NM1      varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_NM2      varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_ADR1     varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_ADR2     varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_ADR3     varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_ADR4     varchar(60) NOT NULL DEFAULT '',
+    CONSIGNNEE_TEL      varchar(30) NOT NULL DEFAULT '',
+    CONSIGNNEE_FAX      varchar(30) NOT NULL DEFAULT '',
+    USE_SIGN_GAZO       int         NOT NULL DEFAULT 0,
+    SUR_INJI_DEC_ZERO   int         NOT NULL DEFAULT 0,
+    TANKA_INJI_DEC_ZERO int         NOT NULL DEFAULT 0,
+    INJI_HIN_CD         int         NOT NULL DEFAULT 0,
+    INJI_HIN_NM2        int         NOT NULL DEFAULT 0
+);
