@@ -22,6 +22,9 @@ Public Module FK01
     Public gstrMyTmpDirNm As String = ""        '作業フォルダ
     Public gstrMyPgIniFullPath As String = ""   'プログラムのiniファイル
 
+    '運用設定
+    Public gstrKIKAKU_TITLE As String = "品名２"  '規格（品名２）の見出し
+
     ''' <summary>The login arguments; the command line unless they are set before FK01_Initialize.</summary>
     Friend garrLoginArgs As String() = Nothing
 
