@@ -10,4 +10,12 @@ Public Module Com06
         Return If(PI_Value, "").Replace("'", "''")
     End Function
 
+    '------------------------------------------------------------------------------------------------
+    '[機能]  yyyyMMdd を yyyy/MM/dd に（8桁でなければそのまま）
+    '------------------------------------------------------------------------------------------------
+    Public Function Com06_DayFmt(ByVal PI_Ymd As String) As String
+        If PI_Ymd Is Nothing OrElse PI_Ymd.Length <> 8 Then Return PI_Ymd
+        Return PI_Ymd.Substring(0, 4) & "/" & PI_Ymd.Substring(4, 2) & "/" & PI_Ymd.Substring(6, 2)
+    End Function
+
 End Module

@@ -86,6 +86,7 @@ Public Class FRM_DL13_002
             ' A failed SetJoken leaves ErrMsg set, so Finally shows it and the dialog stays open.
             ' The printer is saved only after the conditions are stored, but the log line above is
             ' written even when this fails.
+            If Me.ErrCheck(ErrMsg) < 0 Then Exit Sub
             If Me.SetJoken(ErrMsg) < 0 Then Exit Sub
             '印字プリンター詳細設定画面で指定したプリンターを前回記憶する
             Call Com05.Com05_IniSet(FK01.gstrMyPgIniFullPath, Replace(Me.Name, "002", "001"), "ZenkaiPrinterName", Me.cboPrinter.SelectedItem.Text)

@@ -1,7 +1,8 @@
 #!/bin/bash
 # Stand-in services on this machine: a PostgreSQL cluster on a loopback port standing in for
 # the customer's SQL Server, with the schema (src/Schema.sql) and the dialect help
-# (stubs/pg_isnull.sql) loaded. Run again, it starts what is not running and leaves the data.
+# (stubs/pg_isnull.sql) loaded, and CUPS with a CUPS-PDF queue "PDF" standing in for the office
+# printer. Run again, it starts what is not running and leaves the data.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 root=$(dirname "$here")
@@ -25,4 +26,10 @@ if ! psql -d postgres -tAc "SELECT 1 FROM pg_database WHERE datname='miterio'" |
   psql -d postgres -c "CREATE DATABASE miterio OWNER miterio"
   psql -d miterio -U miterio -f "$here/pg_isnull.sql" -f "$root/src/Schema.sql"
 fi
+if ! pgrep -x cupsd >/dev/null; then /usr/sbin/cupsd; sleep 1; fi
+if ! lpstat -p PDF >/dev/null 2>&1; then
+  lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
+  lpoptions -d PDF >/dev/null
+fi
+echo "services: CUPS printer PDF"
 echo "services: PostgreSQL on localhost:$PGPORT (database miterio)"
