@@ -82,12 +82,12 @@ Public Class SearchTests
         MDL_DL13_Main.m_Joken.Mark = DenpyoQuery.enmMark.MarkOff
         Dim dt As DataTable = Search()
         Assert.Equal(1, dt.Rows.Count)
-        Assert.Equal(2000D, dt.Rows(0)("KIN"))
-        Assert.Equal(1L, dt.Rows(0)("MEISAI_CNT"))
+        Assert.Equal(2000D, CDec(dt.Rows(0)("KIN")))
+        Assert.Equal(1L, CLng(dt.Rows(0)("MEISAI_CNT")))
 
         MDL_DL13_Main.m_Joken.Mark = DenpyoQuery.enmMark.All
         MDL_DL13_Main.m_Joken.HinCd = "H1"
-        Assert.Equal(1000D, Search().Rows(0)("KIN"))
+        Assert.Equal(1000D, CDec(Search().Rows(0)("KIN")))
     End Sub
 
 End Class

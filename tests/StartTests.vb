@@ -15,7 +15,7 @@ Public Class StartTests
         Rethrow()
         Assert.Equal("領収書", title)
 
-        Login(C_KAISYA)
+        Login(C_KAISYA, clean:=False)
         Dim log As DataTable = Query("SELECT SOUSA, PG_ID, INPMAN, TANMATU FROM C10_OPE_LOG WHERE KAISYA_CD = ?", C_KAISYA)
         Assert.Equal(1, log.Rows.Count)
         Assert.Equal("起動", log.Rows(0)("SOUSA"))

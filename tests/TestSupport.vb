@@ -8,11 +8,12 @@ Friend Module TestSupport
     Friend Const C_INPMAN As String = "U01"
 
     ''' <summary>Logs in as the program does, for the company of a test class, and deletes its rows.</summary>
-    Friend Sub Login(ByVal kaisyaCd As String, Optional ByVal pgId As String = "DL13")
+    Friend Sub Login(ByVal kaisyaCd As String, Optional ByVal pgId As String = "DL13", Optional ByVal clean As Boolean = True)
         FK01.gstrPgID = pgId
         FK01.garrLoginArgs = New String() {kaisyaCd, C_INPMAN, "TERM01", "端末01"}
         Dim msg As String = ""
         Assert.True(FK01.FK01_Initialize(True, msg) = 0, msg)
+        If Not clean Then Exit Sub
         Dim ds As New DataSet
         FK01.gcnnMain.ExecuteAdapter("SELECT table_name FROM information_schema.columns WHERE column_name = 'kaisya_cd' AND table_schema = 'public'", ds, "T")
         For Each dr As DataRow In ds.Tables("T").Rows
