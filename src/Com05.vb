@@ -41,6 +41,20 @@ Public Module Com05
         Return 0
     End Function
 
+    '------------------------------------------------------------------------------------------------
+    '[機能]  フォルダとファイル名からパスを作る
+    '[戻値]  0:正常 / -255:エラー
+    '------------------------------------------------------------------------------------------------
+    Public Function Com05_PathBuild(ByVal PI_Dir As String, ByVal PI_File As String, ByRef PO_Path As String) As Integer
+        Try
+            PO_Path = Path.Combine(PI_Dir, PI_File)
+            Return 0
+        Catch ex As Exception
+            PO_Path = ""
+            Return -255
+        End Try
+    End Function
+
     Private Function ReadIni(ByVal PI_Path As String) As List(Of String)
         If Not File.Exists(PI_Path) Then Return New List(Of String)
         Return New List(Of String)(File.ReadAllLines(PI_Path, Encoding.UTF8))

@@ -113,10 +113,12 @@ Partial Public Class FRM_FK03_URI
     Private m_ds As DataSet                   ' 抽出したデータセット
 
     ''' <summary>
-    ''' The Win32 Sleep call suspends the calling thread for the given milliseconds. Called on the
+    ''' Suspends the calling thread for the given milliseconds (managed Thread.Sleep). Called on the
     ''' UI thread, the form stops painting and ignores input for that whole time, so waits belong in
     ''' the background workers or must stay very short.
     ''' </summary>
-    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
+    Private Shared Sub Sleep(ByVal dwMilliseconds As Integer)
+        System.Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
 
 End Class

@@ -450,7 +450,7 @@ Partial Public Class FRM_FK03_URI
             ' the launch before the lock is taken.
             If nRet <> 0 Then
                 If nRet > 0 Then
-                    m_sBgErrMsg = "他の端末で 『" & sDispPgName & "』 が起動されているため、" & vbNewLine & _
+                    sErrMsg = "他の端末で 『" & sDispPgName & "』 が起動されているため、" & vbNewLine & _
                     "この端末で 『売上参照』 を起動することはできません。"
                 End If
                 Exit Try
@@ -508,7 +508,7 @@ Partial Public Class FRM_FK03_URI
 
             ' Runs off the UI thread on m_sSql and m_ds; the disabled form keeps the UI from
             ' touching them meanwhile.
-            Select Case gcnnMain.ExecuteAdapter(m_sSql, m_ds, "")
+            Select Case gcnnMain.ExecuteAdapter(m_sSql, m_ds, "", FK03Uri.m_SqlParamsFk03Uri)
                 Case Com01Def.Com01Err.Ok
                     e.Result = Com01Def.Com01Err.Ok
                 Case Com01Def.Com01Err.Inv

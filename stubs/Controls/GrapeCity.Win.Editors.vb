@@ -48,6 +48,11 @@ Namespace GrapeCity.Win.Editors
         UseValidator
     End Enum
 
+    Public Enum ValueSignControl
+        Both
+        NegativeOnly
+    End Enum
+
     Public Class DropDownSettings
         Public Property AllowDrop As Boolean = True
         Public Property AllowResize As Boolean = True
@@ -136,6 +141,20 @@ Namespace GrapeCity.Win.Editors
         Public Property HighlightText As HighlightText
         Public Property PromptChar As Char = "_"c
         Public ReadOnly Property Spin As New SpinSettings
+
+        ''' <summary>Text set as yyyyMMdd (as programs set dates) is shown as yyyy/MM/dd.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal v As String)
+                Dim d As Date
+                If v IsNot Nothing AndAlso Date.TryParseExact(v.Trim(), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then
+                    v = d.ToString(DisplayFormat, Globalization.CultureInfo.InvariantCulture)
+                End If
+                MyBase.Text = v
+            End Set
+        End Property
 
         Public Property Value As Date?
             Get
