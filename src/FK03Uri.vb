@@ -187,7 +187,7 @@ Public Module FK03Uri
             End Select
             sql &= ", LOG_FL, DATA_NO"
             If m_JokenFk03Uri.topN Then
-                sql &= " OFFSET 0 ROWS FETCH NEXT ? ROWS ONLY"
+                sql &= " OFFSET 0 ROWS FETCH NEXT (?) ROWS ONLY"
                 params.Add(FK01.gunyDEN_SEARCH_TOP)
             End If
 
