@@ -8,48 +8,36 @@ Public Class DL46Tests
         Exec("INSERT INTO M01_UNYO (KAISYA_CD, KIKAKU_TITLE) VALUES (?, '規格')", C_KAISYA)
         Exec("INSERT INTO M41_SIRSK (KAISYA_CD, SIRSK_CD, SIRSK_RM) VALUES (?, 'S1', '海外仕入')", C_KAISYA)
         Exec("INSERT INTO M21_JIGYOU (KAISYA_CD, JIGYOU_CD, JIGYOU_RM) VALUES (?, 'J1', '本社'), (?, 'J2', '大阪')", C_KAISYA, C_KAISYA)
-        Login(C_KAISYA, "DL46", clean:=False)    'the options again, with the title
+        Relogin()   'the options again, with the title
         MDL_DL46_Main.m_Joken = Nothing
     End Sub
 
     ''' <summary>
-    ''' Opens the dialog with an owner window, as the example does, and runs the action on it.
-    ''' Message boxes are closed and their caption and text kept in messages; unless expected, one
-    ''' also closes the dialog, so that a failure ends the test instead of waiting.
+    ''' Opens the dialog with an owner window, as the example does, and runs the action on it; a
+    ''' dialog that the action leaves open is closed, so that a failure ends the test. Message boxes
+    ''' are closed, and their texts go to messages (none is expected without it).
     ''' </summary>
     Private Function Open(ByVal action As Action(Of FRM_DL46_002), Optional ByVal messages As List(Of String) = Nothing) As DialogResult
-        Dim seen As New List(Of String)
-        Dim guard As New Timer With {.Interval = 100}
-        AddHandler guard.Tick,
-            Sub()
-                Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm")
-                If box Is Nothing Then Exit Sub
-                seen.Add(box.Text)
-                seen.AddRange(box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                              Where(Function(fi) fi.FieldType Is GetType(String) AndAlso fi.Name.Contains("text")).Select(Function(fi) CStr(fi.GetValue(box))))
-                box.Close()
-                If messages Is Nothing Then
-                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        f.Close()
-                    Next
-                End If
-            End Sub
-        Dim rtn As DialogResult
-        Using owner As New Form, d As New FRM_DL46_002
-            owner.Show()
-            Assert.NotEqual(DialogResult.Abort, d.DialogResult)
-            OnShown(action)
-            guard.Start()
-            rtn = d.ShowDialog(owner)
-            guard.Dispose()
-        End Using
+        Dim seen As List(Of String) = CloseMessageBoxes()
+        Try
+            Using owner As New Form, d As New FRM_DL46_002
+                owner.Show()
+                Assert.NotEqual(DialogResult.Abort, d.DialogResult)
+                OnShown(Of FRM_DL46_002)(Sub(f)
+                                             action(f)
+                                             If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
+                                         End Sub)
+                Open = d.ShowDialog(owner)
+            End Using
+        Finally
+            StopClosingMessageBoxes()
+        End Try
         Rethrow()
         If messages Is Nothing Then
             Assert.Empty(seen)
         Else
             messages.AddRange(seen)
         End If
-        Return rtn
     End Function
 
     Private Sub Key(ByVal d As FRM_DL46_002, ByVal k As Keys)
@@ -177,7 +165,7 @@ Public Class DL46Tests
                                                    d.btnCancel.PerformClick()
                                                End Sub, seen))
         Assert.True(stillOpen)
-        Assert.Equal(New String() {"海外文書(発注)", "受注Noの範囲指定が不正です"}, seen.ToArray())
+        Assert.Equal(New String() {"受注Noの範囲指定が不正です"}, seen.ToArray())
         Assert.Null(MDL_DL46_Main.m_Joken.JyuNoTo)
         Assert.Equal(0, Kyoyu().Rows.Count)
     End Sub
