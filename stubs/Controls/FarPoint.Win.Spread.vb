@@ -617,8 +617,8 @@ Namespace FarPoint.Win.Spread
             FilterBarHeaderStyle = New StyleInfo
             m_RowCount = 0
             m_ColumnCount = 0
-            ActiveRowIndex = -1
-            ActiveColumnIndex = -1
+            ActiveRowIndex = 0
+            ActiveColumnIndex = 0
             OnChanged()
         End Sub
 
@@ -656,7 +656,7 @@ Namespace FarPoint.Win.Spread
                 For Each r As Model.CellRange In Models.Selection.Ranges.ToList()
                     If r.Row >= m_RowCount Then Models.Selection.Ranges.Remove(r)
                 Next
-                If ActiveRowIndex >= m_RowCount Then ActiveRowIndex = m_RowCount - 1
+                If ActiveRowIndex >= m_RowCount Then ActiveRowIndex = Math.Max(0, m_RowCount - 1)
                 OnChanged()
             End Set
         End Property
