@@ -87,8 +87,8 @@ Namespace GrapeCity.Win.Editors
         Inherits List(Of SideButtonBase)
     End Class
 
-    ''' <summary>Text box: the InputMan settings are stored only.</summary>
-    Public Class GcTextBox
+    ''' <summary>What the edit boxes share: the InputMan settings are stored only.</summary>
+    Public MustInherit Class GcEditBase
         Inherits TextBox
         Implements ISupportInitialize
 
@@ -100,16 +100,10 @@ Namespace GrapeCity.Win.Editors
         End Sub
 
         Public Property AcceptsCrLf As CrLfMode
-        Public Property AcceptsTabChar As TabCharMode
-        Public Property AllowSpace As AllowSpace
         Public Property ContentAlignment As ContentAlignment
         Public Property DisabledBackColor As Color
         Public Property DisabledForeColor As Color
-        Public Property Ellipsis As EllipsisMode
         Public Property FlatStyle As FlatStyleEx
-        Public Property Format As String = ""
-        Public Property HighlightText As Boolean
-        Public Property MaxLengthUnit As LengthUnit
         Public ReadOnly Property DropDown As New DropDownSettings
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -119,10 +113,27 @@ Namespace GrapeCity.Win.Editors
         End Sub
     End Class
 
+    Public Class GcTextBox
+        Inherits GcEditBase
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal container As IContainer)
+            MyBase.New(container)
+        End Sub
+
+        Public Property AcceptsTabChar As TabCharMode
+        Public Property AllowSpace As AllowSpace
+        Public Property Ellipsis As EllipsisMode
+        Public Property Format As String = ""
+        Public Property HighlightText As Boolean
+        Public Property MaxLengthUnit As LengthUnit
+    End Class
+
     ''' <summary>Date box: shows the date as yyyy/MM/dd; Value is Nothing while the text is no date.</summary>
     Public Class GcDate
-        Inherits TextBox
-        Implements ISupportInitialize
+        Inherits GcEditBase
 
         Public Const DisplayFormat As String = "yyyy/MM/dd"
 
@@ -130,14 +141,9 @@ Namespace GrapeCity.Win.Editors
         End Sub
 
         Public Sub New(ByVal container As IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
-        Public Property AcceptsCrLf As CrLfMode
-        Public Property ContentAlignment As ContentAlignment
-        Public Property DisabledBackColor As Color
-        Public Property DisabledForeColor As Color
-        Public Property FlatStyle As FlatStyleEx
         Public Property HighlightText As HighlightText
         Public Property PromptChar As Char = "_"c
         Public ReadOnly Property Spin As New SpinSettings
@@ -168,12 +174,6 @@ Namespace GrapeCity.Win.Editors
                 Text = If(v.HasValue, v.Value.ToString(DisplayFormat, Globalization.CultureInfo.InvariantCulture), "")
             End Set
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class NumberIntegerPartField
@@ -192,24 +192,17 @@ Namespace GrapeCity.Win.Editors
 
     ''' <summary>Number box: Value is Nothing while the text is empty or no number.</summary>
     Public Class GcNumber
-        Inherits TextBox
-        Implements ISupportInitialize
+        Inherits GcEditBase
 
         Public Sub New()
         End Sub
 
         Public Sub New(ByVal container As IContainer)
-            container.Add(Me)
+            MyBase.New(container)
         End Sub
 
-        Public Property AcceptsCrLf As CrLfMode
-        Public Property ContentAlignment As ContentAlignment
-        Public Property DisabledBackColor As Color
-        Public Property DisabledForeColor As Color
-        Public Property FlatStyle As FlatStyleEx
         Public Property HighlightText As Boolean
         Public Property ValueSign As Integer
-        Public ReadOnly Property DropDown As New DropDownSettings
         Public ReadOnly Property Spin As New SpinSettings
         Public ReadOnly Property Fields As New NumberFields
         Public ReadOnly Property SideButtons As New SideButtonCollection
@@ -226,12 +219,6 @@ Namespace GrapeCity.Win.Editors
                 Text = If(v.HasValue, v.Value.ToString(Globalization.CultureInfo.InvariantCulture), "")
             End Set
         End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     ''' <summary>An item of a GcComboBox: the shown text and a tag.</summary>
