@@ -191,8 +191,8 @@ Public Module FK01
                 PO_ErrMsg = "起動PGテーブルの読み込みに失敗しました。"
                 Return -255
         End Select
-        If gcnnMain.ExecuteNonQuery("DELETE FROM C14_ACTIVE_PG WHERE KAISYA_CD = ? AND PG_ID = ? AND TANID = ?", gstrKaiCd, PI_PgId, gstrTanmatu) < 0 OrElse
-           gcnnMain.ExecuteNonQuery("INSERT INTO C14_ACTIVE_PG (KAISYA_CD, PG_ID, TANID, INPMAN) VALUES (?, ?, ?, ?)", gstrKaiCd, PI_PgId, gstrTanmatu, gstrInpMan) < 0 Then
+        If FK01_FncClear_PGID(PI_PgId, PO_ErrMsg) < 0 Then Return -255
+        If gcnnMain.ExecuteNonQuery("INSERT INTO C14_ACTIVE_PG (KAISYA_CD, PG_ID, TANID, INPMAN) VALUES (?, ?, ?, ?)", gstrKaiCd, PI_PgId, gstrTanmatu, gstrInpMan) < 0 Then
             PO_ErrMsg = "起動PGテーブルの書き込みに失敗しました。"
             Return -255
         End If
