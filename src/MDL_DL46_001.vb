@@ -60,6 +60,39 @@ Public NotInheritable Class MDL_DL46_001
     End Structure
 
     '------------------------------------------------------------------------------------------------
+    '[機能]  会社の運用設定（M02_DL46_KYOYU）を m_Joken の共有設定へ読み込む
+    '        会社の行がなければ m_Joken はそのまま、失敗したら例外を投げる
+    '------------------------------------------------------------------------------------------------
+    Public Shared Sub ReadUnyo_Kyoyu()
+        Dim ds As New DataSet
+        Select Case FK01.gcnnMain.ExecuteAdapter(
+            "SELECT CONSIGNNEE_NM1, CONSIGNNEE_NM2, CONSIGNNEE_ADR1, CONSIGNNEE_ADR2, CONSIGNNEE_ADR3, CONSIGNNEE_ADR4, " &
+            "CONSIGNNEE_TEL, CONSIGNNEE_FAX, USE_SIGN_GAZO, SUR_INJI_DEC_ZERO, TANKA_INJI_DEC_ZERO, " &
+            "INJI_HIN_CD, INJI_HIN_NM2 FROM M02_DL46_KYOYU WHERE KAISYA_CD = ?", ds, "KYOYU", FK01.gstrKaiCd)
+            Case Com01Def.Com01Err.Inv
+                Exit Sub
+            Case Is <> Com01Def.Com01Err.Ok
+                Throw New ApplicationException("共有設定の読み込みに失敗しました")
+        End Select
+        Dim dr As DataRow = ds.Tables("KYOYU").Rows(0)
+        With MDL_DL46_Main.m_Joken
+            .Consignnee_Nm1 = CStr(dr("CONSIGNNEE_NM1"))
+            .Consignnee_Nm2 = CStr(dr("CONSIGNNEE_NM2"))
+            .Consignnee_Adr1 = CStr(dr("CONSIGNNEE_ADR1"))
+            .Consignnee_Adr2 = CStr(dr("CONSIGNNEE_ADR2"))
+            .Consignnee_Adr3 = CStr(dr("CONSIGNNEE_ADR3"))
+            .Consignnee_Adr4 = CStr(dr("CONSIGNNEE_ADR4"))
+            .Consignnee_Tel = CStr(dr("CONSIGNNEE_TEL"))
+            .Consignnee_Fax = CStr(dr("CONSIGNNEE_FAX"))
+            .UseSignGazo = CInt(dr("USE_SIGN_GAZO")) <> 0
+            .SurInjiDecZero = CType(CInt(dr("SUR_INJI_DEC_ZERO")), enmInjiDecimalZero)
+            .TankaInjiDecZero = CType(CInt(dr("TANKA_INJI_DEC_ZERO")), enmInjiDecimalZero)
+            .InjiHinCd = CInt(dr("INJI_HIN_CD")) <> 0
+            .InjiHinNm2 = CInt(dr("INJI_HIN_NM2")) <> 0
+        End With
+    End Sub
+
+    '------------------------------------------------------------------------------------------------
     '[機能]  m_Joken の共有設定を会社の運用設定（M02_DL46_KYOYU、一社一行）へ書き込む
     '        失敗したら例外を投げる
     '------------------------------------------------------------------------------------------------

@@ -129,6 +129,38 @@ Public Class DL46Tests
     End Sub
 
     <Fact>
+    Public Sub SharedSettings_AreReadBack_ANewDialogShowsThem_AndAnUnchangedOkKeepsTheRow()
+        Data()
+        ' No row for the company: the read leaves m_Joken as it is.
+        MDL_DL46_Main.m_Joken.Consignnee_Nm2 = "kept"
+        MDL_DL46_001.ReadUnyo_Kyoyu()
+        Assert.Equal("kept", MDL_DL46_Main.m_Joken.Consignnee_Nm2)
+
+        Assert.Equal(DialogResult.OK, Open(Sub(d)
+                                               d.txtConsignnee_Nm1.Text = "Acme Trading Ltd."
+                                               d.txtConsignnee_Tel.Text = "03-9999"
+                                               d.radSurDecInjiZero.Checked = True
+                                               d.chkInjiHinCd.Checked = True
+                                               d.btnOk.PerformClick()
+                                           End Sub))
+        Dim stored As Object() = Kyoyu().Rows(0).ItemArray
+        MDL_DL46_Main.m_Joken = Nothing
+        MDL_DL46_001.ReadUnyo_Kyoyu()
+        Assert.Equal(DialogResult.OK, Open(Sub(d)
+                                               Assert.Equal("Acme Trading Ltd.", d.txtConsignnee_Nm1.Text)
+                                               Assert.Equal("kept", d.txtConsignnee_Nm2.Text)
+                                               Assert.Equal("03-9999", d.txtConsignnee_Tel.Text)
+                                               Assert.True(d.radSurDecInjiZero.Checked)
+                                               Assert.True(d.radTankaDecInjiNasi.Checked)
+                                               Assert.True(d.chkInjiHinCd.Checked)
+                                               Assert.False(d.chkUseSignGazo.Checked)
+                                               d.btnOk.PerformClick()
+                                           End Sub))
+        Assert.Equal(stored, Kyoyu().Rows(0).ItemArray)
+        Assert.Equal(New Object() {"Acme Trading Ltd.", "03-9999", 0, 1, 0, 1, 0}, stored)
+    End Sub
+
+    <Fact>
     Public Sub LeavingTheBoxes_PadsNumbersAndRaisesTheTo_AndOkRefusesAReversedRange()
         Data()
         Dim seen As New List(Of String)

@@ -1,11 +1,18 @@
 '------------------------------------------------------------------------------------------------
-' 例：海外文書(発注)の詳細設定 FRM_DL46_002 を開き、OKで保存された内容を表示する
+' 例：会社の共有設定を読み込んでから海外文書(発注)の詳細設定 FRM_DL46_002 を開き、OKで保存された内容を表示する
 ' (FK01 is initialised by the caller)
 '------------------------------------------------------------------------------------------------
 Public Module Dl46Example
 
     Public Sub Run(ByVal owner As Form)
         Dim rtn As DialogResult
+        '共有設定の読み込み（DL46の起動時と同じ）
+        Try
+            MDL_DL46_001.ReadUnyo_Kyoyu()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, FK01.gstrPgID, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End Try
         Using dlg As New FRM_DL46_002
             ' The dialog has already shown its message when set-up failed.
             If dlg.DialogResult = DialogResult.Abort Then
