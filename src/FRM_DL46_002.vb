@@ -554,6 +554,7 @@ Public Class FRM_DL46_002
             txtOutDir.Text = tmp
 
         End If
+        fbd.Dispose()
     End Sub
 
 
