@@ -1,4 +1,4 @@
-' Job 6: the overseas-document detail settings FRM_DL46_002, opened as the example opens it.
+' The overseas-document detail settings FRM_DL46_002, opened as the example opens it.
 Public Class DL46Tests
 
     Private Const C_KAISYA As String = "T07"

@@ -1,4 +1,4 @@
-' Job 5: the dedicated slip view (F10 / 伝票表示) from FRM_FK03_URI, which starts the viewer
+' The dedicated slip view (F10 / 伝票表示) from FRM_FK03_URI, which starts the viewer
 ' FkHb_D11S.exe (the stand-in built next to the program) and waits for its window row.
 Public Class DenpyoHyoujiTests
 

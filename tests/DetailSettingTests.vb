@@ -1,4 +1,4 @@
-' Job 3: the receipt detail settings FRM_DL13_002, opened from the main window.
+' The receipt detail settings FRM_DL13_002, opened from the main window.
 Public Class DetailSettingTests
 
     Private Const C_KAISYA As String = "T04"

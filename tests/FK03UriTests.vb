@@ -1,4 +1,4 @@
-' Job 4: the sales-slip search dialog FRM_FK03_URI, opened with an owner window as the example does.
+' The sales-slip search dialog FRM_FK03_URI, opened with an owner window as the example does.
 Public Class FK03UriTests
 
     Private Const C_KAISYA As String = "T05"

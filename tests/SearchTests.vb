@@ -1,4 +1,4 @@
-' Job 2: searching the slips for receipts in the main window.
+' Searching the slips for receipts in the main window.
 Public Class SearchTests
 
     Private Const C_KAISYA As String = "T03"

@@ -1,4 +1,4 @@
-' Job 1: starting the receipt program.
+' Starting the receipt program.
 Public Class StartTests
 
     Private Const C_KAISYA As String = "T01"
