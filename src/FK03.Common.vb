@@ -980,8 +980,8 @@ Partial Public Class FRM_FK03_URI
     ''' <remarks></remarks>
     Private Function ShrinkJoken2Panel(ByRef PO_ErrMsg As String) As Integer
         ShrinkJoken2Panel = -255
-        Dim ctl As Control = New Control
-        Dim wctl As Control = New Control
+        Dim ctl As Control
+        Dim wctl As Control
         Dim bVisible As Boolean
         Dim nMaxBottom As Integer = 0
 

@@ -466,12 +466,9 @@ Public Class FRM_DL46_002
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub txtDenYmdFr_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDenYmdFr.Validated
-        Dim txtF As Ctl_GcColorDate = txtDenYmdFr
-        Dim txtT As Ctl_GcColorDate = txtDenYmdTo
-
         ' Trimmed because the prompt character is a space, so an empty date shows as blanks. Only
         ' From has a handler, so To is adjusted when From changes and never the other way.
-        If Trim(txtT.Text) < Trim(txtF.Text) Then txtT.Text = txtF.Text
+        If Trim(txtDenYmdTo.Text) < Trim(txtDenYmdFr.Text) Then txtDenYmdTo.Text = txtDenYmdFr.Text
 
     End Sub
 

@@ -27,68 +27,32 @@ Partial Public Class FRM_FK03_URI
             ' The trimmed text is written back into each control, so the screen shows the trimmed
             ' value and the checks and conditions below read trimmed text. Slip number, slip date
             ' and amount are not trimmed here.
-            Dim gctxtTokskCd As Ctl_GcCdBox
-            gctxtTokskCd = txtTokskCd
-            gctxtTokskCd.Text = gctxtTokskCd.Text.Trim
-            Dim gctxtTokskNm_Like As Ctl_GcColorText
-            gctxtTokskNm_Like = txtTokskNm_Like
-            gctxtTokskNm_Like.Text = gctxtTokskNm_Like.Text.Trim
+            txtTokskCd.Text = txtTokskCd.Text.Trim
+            txtTokskNm_Like.Text = txtTokskNm_Like.Text.Trim
 
-            Dim gctxtJyuNo_Fr As Ctl_GcColorText
-            gctxtJyuNo_Fr = txtJyuNo_Fr
-            gctxtJyuNo_Fr.Text = gctxtJyuNo_Fr.Text.Trim
-            Dim gctxtJyuNo_To As Ctl_GcColorText
-            gctxtJyuNo_To = txtJyuNo_To
-            gctxtJyuNo_To.Text = gctxtJyuNo_To.Text.Trim
-            Dim gctxtKykNo_Fr As Ctl_GcColorText
-            gctxtKykNo_Fr = txtKykNo_Fr
-            gctxtKykNo_Fr.Text = gctxtKykNo_Fr.Text.Trim
-            Dim gctxtKykNo_To As Ctl_GcColorText
-            gctxtKykNo_To = txtKykNo_To
-            gctxtKykNo_To.Text = gctxtKykNo_To.Text.Trim
+            txtJyuNo_Fr.Text = txtJyuNo_Fr.Text.Trim
+            txtJyuNo_To.Text = txtJyuNo_To.Text.Trim
+            txtKykNo_Fr.Text = txtKykNo_Fr.Text.Trim
+            txtKykNo_To.Text = txtKykNo_To.Text.Trim
 
-            Dim gcdNounyu As Ctl_GcCdBox
-            gcdNounyu = txtNounyuCd
-            gcdNounyu.Text = gcdNounyu.Text.Trim
+            txtNounyuCd.Text = txtNounyuCd.Text.Trim
 
-            Dim gctxtGotantou_Like As Ctl_GcColorText
-            gctxtGotantou_Like = txtGotantou_Like
-            gctxtGotantou_Like.Text = gctxtGotantou_Like.Text.Trim
-            Dim gcdbojo As Ctl_GcCdBox
-            gcdbojo = txtBukaCd
-            gcdbojo.Text = gcdbojo.Text.Trim
-            Dim gcdTanto As Ctl_GcCdBox
-            gcdTanto = txtTanCd
-            gcdTanto.Text = gcdTanto.Text.Trim
+            txtGotantou_Like.Text = txtGotantou_Like.Text.Trim
+            txtBukaCd.Text = txtBukaCd.Text.Trim
+            txtTanCd.Text = txtTanCd.Text.Trim
 
-            Dim gctxtTekiNm_Like As Ctl_GcColorText
-            gctxtTekiNm_Like = txtTekiNm_Like
-            gctxtTekiNm_Like.Text = gctxtTekiNm_Like.Text.Trim
+            txtTekiNm_Like.Text = txtTekiNm_Like.Text.Trim
 
-            Dim gctxtTokskTno As Ctl_GcColorText
-            gctxtTokskTno = txtTokskTno
-            gctxtTokskTno.Text = gctxtTokskTno.Text.Trim
+            txtTokskTno.Text = txtTokskTno.Text.Trim
 
-            Dim gcdHin As Ctl_GcCdBox
-            gcdHin = txtHinCd
-            gcdHin.Text = gcdHin.Text.Trim
+            txtHinCd.Text = txtHinCd.Text.Trim
 
-            Dim gctxtBusyoNm_Like As Ctl_GcColorText
-            gctxtBusyoNm_Like = txtBusyoNm_Like
-            gctxtBusyoNm_Like.Text = gctxtBusyoNm_Like.Text.Trim
-            Dim gctxtKenmei_Like As Ctl_GcColorText
-            gctxtKenmei_Like = txtKenmei_Like
-            gctxtKenmei_Like.Text = gctxtKenmei_Like.Text.Trim
-            Dim gctxtHinNm_Like As Ctl_GcColorText
-            gctxtHinNm_Like = txtHinNm_Like
-            gctxtHinNm_Like.Text = gctxtHinNm_Like.Text.Trim
-            Dim gctxtBikou_Like As Ctl_GcColorText
-            gctxtBikou_Like = txtBikou_Like
-            gctxtBikou_Like.Text = gctxtBikou_Like.Text.Trim
+            txtBusyoNm_Like.Text = txtBusyoNm_Like.Text.Trim
+            txtKenmei_Like.Text = txtKenmei_Like.Text.Trim
+            txtHinNm_Like.Text = txtHinNm_Like.Text.Trim
+            txtBikou_Like.Text = txtBikou_Like.Text.Trim
 
-            Dim gcdInpman As Ctl_GcCdBox
-            gcdInpman = txtInpmanCd
-            gcdInpman.Text = gcdInpman.Text.Trim
+            txtInpmanCd.Text = txtInpmanCd.Text.Trim
 
             '----- 相互チェック -----
             '伝票No
