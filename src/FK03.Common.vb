@@ -200,7 +200,7 @@ Partial Public Class FRM_FK03_URI
     ''' </remarks>
     Private Sub FRM_FK03_URI_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim strErrMsg As String = ""
-        Dim strSQLRet As String = ""
+        Dim strIniValue As String = ""
 
         ' The first Load sets up placement and widths. Later Loads come from showing the hidden
         ' form again and only refresh data.
@@ -220,12 +220,12 @@ Partial Public Class FRM_FK03_URI
             DispJoken2(m_IsDispJoken2)
             Dim nFormMaxsize As Integer
             '最大化フラグ取得
-            If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "WindowState", strSQLRet) = 0) AndAlso
-            (IsNumeric(strSQLRet)) Then
+            If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "WindowState", strIniValue) = 0) AndAlso
+            (IsNumeric(strIniValue)) Then
                 ' The value is CInt(FormWindowState) as saved on dispose: 0 Normal, 1 Minimized, 2
                 ' Maximized. A saved 1 is placed at the top right instead of reopening minimized.
                 ' 0 restores each stored bound that is present and numeric.
-                nFormMaxsize = CInt(strSQLRet)
+                nFormMaxsize = CInt(strIniValue)
                 ' 1: 自身から見て右上に配置  2:最大化
                 If nFormMaxsize = 1 Then
                     Com09.COM09_LocateForm(Me, Com09.Com09_PosH.Right, Com09.Com09_PosV.Top)
@@ -234,24 +234,24 @@ Partial Public Class FRM_FK03_URI
                 Else
 
                     'showで表示される位置を決定
-                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenLeft", strSQLRet) = 0) AndAlso
-                        (IsNumeric(strSQLRet)) Then
-                        Me.Left = CInt(strSQLRet)
+                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenLeft", strIniValue) = 0) AndAlso
+                        (IsNumeric(strIniValue)) Then
+                        Me.Left = CInt(strIniValue)
                     End If
 
-                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenTop", strSQLRet) = 0) AndAlso
-                        (IsNumeric(strSQLRet)) Then
-                        Me.Top = CInt(strSQLRet)
+                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenTop", strIniValue) = 0) AndAlso
+                        (IsNumeric(strIniValue)) Then
+                        Me.Top = CInt(strIniValue)
                     End If
 
-                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenWidth", strSQLRet) = 0) AndAlso
-                        (IsNumeric(strSQLRet)) Then
-                        Me.Width = CInt(strSQLRet)
+                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenWidth", strIniValue) = 0) AndAlso
+                        (IsNumeric(strIniValue)) Then
+                        Me.Width = CInt(strIniValue)
                     End If
 
-                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenHeight", strSQLRet) = 0) AndAlso
-                        (IsNumeric(strSQLRet)) Then
-                        Me.Height = CInt(strSQLRet)
+                    If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "GamenHeight", strIniValue) = 0) AndAlso
+                        (IsNumeric(strIniValue)) Then
+                        Me.Height = CInt(strIniValue)
                     End If
                 End If
             Else

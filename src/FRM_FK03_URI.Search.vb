@@ -309,7 +309,7 @@ Partial Public Class FRM_FK03_URI
     Private Sub SelectData()
 
         Dim sErrMsg As String = ""
-        Dim typPM01Out As New gtypFK03Uri
+        Dim typFK03UriOut As New gtypFK03Uri
 
         Try
             m_SansyoInfo.SelLst.Clear()
@@ -337,8 +337,8 @@ Partial Public Class FRM_FK03_URI
                     ' RowCount is a count, so the last row is Row + RowCount - 1.
                     For rowIdx = oneRange.Row To oneRange.Row + oneRange.RowCount - 1
                         dr = m_ds.Tables(0).Rows(rowIdx)
-                        SetToStruct(dr, typPM01Out)
-                        m_SansyoInfo.SelLst.Add(typPM01Out)
+                        SetToStruct(dr, typFK03UriOut)
+                        m_SansyoInfo.SelLst.Add(typFK03UriOut)
                     Next rowIdx
                 Next
             Else
@@ -349,8 +349,8 @@ Partial Public Class FRM_FK03_URI
                 OrElse spd1_Main.ActiveRowIndex < 0 Then Exit Try
 
                 dr = m_ds.Tables(0).Rows(spd1_Main.ActiveRowIndex)
-                SetToStruct(dr, typPM01Out)
-                m_SansyoInfo.SelLst.Add(typPM01Out)
+                SetToStruct(dr, typFK03UriOut)
+                m_SansyoInfo.SelLst.Add(typFK03UriOut)
             End If
 
             ' The form closes only when at least one slip was collected; otherwise it stays open
