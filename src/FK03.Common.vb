@@ -79,11 +79,11 @@ Partial Public Class FRM_FK03_URI
 
             End With
 
-            ' Column 5 is hidden here. RestoreColWidth only restores visible columns, so this
-            ' column's saved width is not applied while the option is off.
+            ' The contract-number column is hidden here. RestoreColWidth only restores visible
+            ' columns, so this column's saved width is not applied while the option is off.
             If FK01.gunyTEIKI_URI_OPTION <> FKDef.genmTeikiUriOption.Ari Then
                 '定期売上がなければ
-                spd1_Main.Columns(5).Visible = False
+                spd1_Main.Columns(FK03Uri.colIdx_FK03Uri.KYK_NO).Visible = False
             End If
 
             '-----------------------------------------------------------------------------------
@@ -133,27 +133,27 @@ Partial Public Class FRM_FK03_URI
                 txtKykNo_To.Visible = False
             End If
 
-            ' 0 means log data is always excluded. The log choice panel and log column 0 are
-            ' hidden and disabled so the user cannot switch to including it.
-            If m_InitialCond.Default_LogData = 0 Then
+            ' DecludeOnly means log data is always excluded. The log choice panel and log column
+            ' are hidden and disabled so the user cannot switch to including it.
+            If m_InitialCond.Default_LogData = FK03Uri.genmFK03UriInitialCond_LogData.DecludeOnly Then
                 'ログ：除くのみとき、項目を非表示に
                 lblLogData_Title.Visible = False
                 With pnlLogData
                     .Enabled = False
                     .Visible = False
                 End With
-                spd1_Main.Columns(0).Visible = False
+                spd1_Main.Columns(FK03Uri.colIdx_FK03Uri.LOG_FL).Visible = False
             Else
                 lblLogData_Title.Visible = True
                 With pnlLogData
                     .Enabled = True
                     .Visible = True
                 End With
-                spd1_Main.Columns(0).Visible = True
+                spd1_Main.Columns(FK03Uri.colIdx_FK03Uri.LOG_FL).Visible = True
             End If
             ' Default_ApprovalState is a bit set. 1, 2, 4 and 16 preset the approval check boxes
             ' in InitJoken. 128 locks the whole approval panel so those presets cannot be changed.
-            If (m_InitialCond.Default_ApprovalState And 128) = 128 Then
+            If (m_InitialCond.Default_ApprovalState And FK03Uri.C_APPROVAL_LOCK) = FK03Uri.C_APPROVAL_LOCK Then
                 ChangeEnabled_ApprovalState(False)
             End If
 
@@ -544,7 +544,7 @@ Partial Public Class FRM_FK03_URI
                         ' A floor of 5 for visible columns. This matches the check in
                         ' RestoreColWidth, so a dragged-shut column is never saved too narrow to
                         ' restore. Hidden columns are not forced wider.
-                        If .Visible AndAlso .Width < 5 Then .Width = 5
+                        If .Visible AndAlso .Width < C_DISPCOL_WIDTH_MIN Then .Width = C_DISPCOL_WIDTH_MIN
                     End With
                 Next
             Next
@@ -752,7 +752,7 @@ Partial Public Class FRM_FK03_URI
                         ' column saves a near-zero width.
                         If (Com05.Com05_IniGet(FK01.gstrMyPgIniFullPath, m_sIniSectionNm, "ColWidth_" & CType(idx, FK03Uri.colIdx_FK03Uri).ToString, strWork) = 0) AndAlso
                         (IsNumeric(strWork)) AndAlso
-                        CInt(strWork) >= 5 Then       '保存されているにしては小さい値が返されたら、カラム非表示等の可能性が高い。
+                        CInt(strWork) >= C_DISPCOL_WIDTH_MIN Then       '保存されているにしては小さい値が返されたら、カラム非表示等の可能性が高い。
                             .Width = CInt(strWork)
                         End If
                     End If
@@ -866,13 +866,13 @@ Partial Public Class FRM_FK03_URI
             txtDenYmd_To.Text = m_sSearchYmd_2_Def
 
             ''' 管理検索(保存。更新保存=チェック)
-            chkApproval_Save.Checked = (m_InitialCond.Default_ApprovalState And 1) = 1
+            chkApproval_Save.Checked = (m_InitialCond.Default_ApprovalState And FK03Uri.C_APPROVAL_SAVE) = FK03Uri.C_APPROVAL_SAVE
             ''' 管理検索(申請中。更新申請中=チェック)
-            chkApproval_Request.Checked = (m_InitialCond.Default_ApprovalState And 2) = 2
+            chkApproval_Request.Checked = (m_InitialCond.Default_ApprovalState And FK03Uri.C_APPROVAL_REQUEST) = FK03Uri.C_APPROVAL_REQUEST
             ''' 管理検索(戻し。戻し=チェック)
-            chkApproval_Back.Checked = (m_InitialCond.Default_ApprovalState And 4) = 4
+            chkApproval_Back.Checked = (m_InitialCond.Default_ApprovalState And FK03Uri.C_APPROVAL_BACK) = FK03Uri.C_APPROVAL_BACK
             ''' 管理検索(承認済)
-            chkApproval_ApproveEnd.Checked = (m_InitialCond.Default_ApprovalState And 16) = 16
+            chkApproval_ApproveEnd.Checked = (m_InitialCond.Default_ApprovalState And FK03Uri.C_APPROVAL_APPROVEEND) = FK03Uri.C_APPROVAL_APPROVEEND
             '''  計上区分
             Select Case m_InitialCond.Default_KeijoFl
                 Case FK03Uri.genmFK03InitialCond_KeijoFl.Mi

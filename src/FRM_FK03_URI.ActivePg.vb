@@ -126,7 +126,7 @@ Partial Public Class FRM_FK03_URI
             jErr = FK01.gcnnMain.ExecuteAdapter(sSQL, dsWk, "")
             ' Inv (15) is passed back as 15 with no message. Any other failure returns -255 with a
             ' message.
-            If jErr <> 0 Then
+            If jErr <> Com01Def.Com01Err.Ok Then
                 If jErr = Com01Def.Com01Err.Inv Then
                     rtn = 15
                 Else

@@ -499,7 +499,7 @@ Partial Public Class FRM_FK03_URI
         Dim sErrMsg As String = ""
         Dim bDataFetchOK As Boolean = False
         Try
-            If CInt(e.Result) = -255 Then
+            If CInt(e.Result) = Com01Def.Com01Err.Err Then
                 If m_sBgErrMsg <> "" Then
                     sErrMsg = m_sBgErrMsg
                 Else
@@ -525,40 +525,40 @@ Partial Public Class FRM_FK03_URI
                 With spd1_Main
                     ' LOG_FL marks any nonzero value, but KEIJO_FL marks only the value 1.
                     If CInt(dr("LOG_FL")) = 0 Then
-                        .Cells(row, 0).Value = ""
+                        .Cells(row, colIdx_FK03Uri.LOG_FL).Value = ""
                     Else
-                        .Cells(row, 0).Value = "■"
+                        .Cells(row, colIdx_FK03Uri.LOG_FL).Value = "■"
                     End If
-                    .Cells(row, 1).Value = CInt(dr("DEN_NO"))
-                    .Cells(row, 2).Value = Com06.Com06_DayFmt(CStr(dr("DEN_YMD")))
+                    .Cells(row, colIdx_FK03Uri.DEN_NO).Value = CInt(dr("DEN_NO"))
+                    .Cells(row, colIdx_FK03Uri.DEN_YMD).Value = Com06.Com06_DayFmt(CStr(dr("DEN_YMD")))
                     If CInt(dr("KEIJO_FL")) = 1 Then
-                        .Cells(row, 3).Value = "■"
+                        .Cells(row, colIdx_FK03Uri.KEIJO_FL).Value = "■"
                     Else
-                        .Cells(row, 3).Value = ""
+                        .Cells(row, colIdx_FK03Uri.KEIJO_FL).Value = ""
                     End If
-                    .Cells(row, 4).Value = CStr(dr("JYU_NO"))
-                    .Cells(row, 5).Value = CStr(dr("KYK_NO"))
-                    .Cells(row, 6).Value = CStr(dr("KENMEI"))
-                    .Cells(row, 7).Value = CStr(dr("TOKSK_CD"))
-                    .Cells(row, 8).Value = CStr(dr("TOKSK_NM1"))
-                    .Cells(row, 9).Value = CStr(dr("NOUNYU_NM1"))
+                    .Cells(row, colIdx_FK03Uri.JYU_NO).Value = CStr(dr("JYU_NO"))
+                    .Cells(row, colIdx_FK03Uri.KYK_NO).Value = CStr(dr("KYK_NO"))
+                    .Cells(row, colIdx_FK03Uri.KENMEI).Value = CStr(dr("KENMEI"))
+                    .Cells(row, colIdx_FK03Uri.TOKSK_CD).Value = CStr(dr("TOKSK_CD"))
+                    .Cells(row, colIdx_FK03Uri.TOKSK_NM1).Value = CStr(dr("TOKSK_NM1"))
+                    .Cells(row, colIdx_FK03Uri.NOUNYU_NM1).Value = CStr(dr("NOUNYU_NM1"))
 
-                    .Cells(row, 10).Value = CStr(dr("BUSYO_NM"))
-                    .Cells(row, 11).Value = CStr(dr("GOTANTOU"))
+                    .Cells(row, colIdx_FK03Uri.BUSYO_NM).Value = CStr(dr("BUSYO_NM"))
+                    .Cells(row, colIdx_FK03Uri.GOTANTOU).Value = CStr(dr("GOTANTOU"))
 
-                    .Cells(row, 12).Value = CStr(dr("TAN_RM"))
+                    .Cells(row, colIdx_FK03Uri.TAN_RM).Value = CStr(dr("TAN_RM"))
 
-                    .Cells(row, 13).Value = CStr(dr("TEKI_NM1"))
+                    .Cells(row, colIdx_FK03Uri.TEKI_NM1).Value = CStr(dr("TEKI_NM1"))
 
-                    .Cells(row, 14).Value = Com06.Com06_DayFmt(Com06.Com06_99toDD(CStr(dr("SIME_YMD"))))
+                    .Cells(row, colIdx_FK03Uri.SIME_YMD).Value = Com06.Com06_DayFmt(Com06.Com06_99toDD(CStr(dr("SIME_YMD"))))
 
-                    .Cells(row, 15).Value = CInt(dr("LINE_CNT"))
-                    .Cells(row, 16).Value = CDec(dr("TOTAL_KIN"))
+                    .Cells(row, colIdx_FK03Uri.LINE_CNT).Value = CInt(dr("LINE_CNT"))
+                    .Cells(row, colIdx_FK03Uri.TOTAL_KIN).Value = CDec(dr("TOTAL_KIN"))
 
                     '入力者
                     '入力日付
-                    .Cells(row, 17).Value = CStr(dr("INPMAN_RM"))
-                    .Cells(row, 18).Value = CStr(dr("CHG_YMD"))
+                    .Cells(row, colIdx_FK03Uri.INPMAN_RM).Value = CStr(dr("INPMAN_RM"))
+                    .Cells(row, colIdx_FK03Uri.CHG_YMD).Value = CStr(dr("CHG_YMD"))
 
                 End With
             Next row
