@@ -113,8 +113,6 @@ Module DenpyoQuery
     ''' returns -255 with PO_ErrMsg set, and m_dtDenpyo keeps its previous contents.
     ''' </summary>
     Public Function GetData_Denpyo(ByRef PO_ds As DataSet, ByRef PO_ErrMsg As String) As Integer
-        Dim strSql As New StringBuilder
-
         Dim intRtn As Integer = -255
 
         Try
@@ -376,8 +374,6 @@ Module DenpyoQuery
     '------------------------------------------------------------------------------------------------
     Public Function SubMakeJokenSql(ByVal PI_Type As String) As Integer
         m_JokenSql.Length = 0
-        Dim strSql As New System.Text.StringBuilder
-        Dim ds As New DataSet
         Dim IntRtn As Integer = -255
         ' Joken is a Structure, so this is a copy, and nothing here changes m_Joken.
         Dim Joken As Joken = MDL_DL13_Main.m_Joken
