@@ -255,7 +255,7 @@ Namespace GrapeCity.Win.Editors
         Public Shadows Property FlatStyle As FlatStyleEx
         Public Property [ReadOnly] As Boolean
         Public Property Modified As Boolean
-        Public ReadOnly Property DropDown As New DropDownSettings
+        Public Shadows ReadOnly Property DropDown As New DropDownSettings
         Public ReadOnly Property Spin As New SpinSettings
         Public ReadOnly Property ListDisabledItemStyle As New ItemStyle
         Public ReadOnly Property ListHeaderPane As New ListHeaderPane
